@@ -233,7 +233,7 @@ Partial Public Class frmLogPath
             ' and its state stay in memory.
             Dim MF As New Form1
             Dim Par As New Parent
-            Dim act As System.Windows.Forms.Form = System.Windows.Forms.Form.ActiveForm
+            Dim act As System.Windows.Forms.Form = Me.MdiParent
 
             MF.MdiParent = act
             Call MF.Show()
