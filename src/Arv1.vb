@@ -1,6 +1,6 @@
 ''' <summary>
-''' Base form of the configuration page (frmLogPath): a page stands at the top left corner of the
-''' main window instead of cascading.
+''' Base form of the pages (frmLogPath and the main page, Form1): a page stands at the top left
+''' corner of the main window instead of cascading.
 ''' </summary>
 Public Class Arv1
     Inherits System.Windows.Forms.Form

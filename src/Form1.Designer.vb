@@ -1,5 +1,5 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
+    Inherits Arv1
 
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -83,7 +83,6 @@ Partial Class Form1
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Form1"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.ResumeLayout(False)
 
     End Sub

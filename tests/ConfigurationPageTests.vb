@@ -111,7 +111,7 @@ Public Class ConfigurationPageTests
         LP.Btn_Main.PerformClick()
         Assert.False(LP.Visible)
         Dim MF = P.MdiChildren.OfType(Of Form1).Single(Function(F) F.Visible)
-        MF.Cbx_Shops.SelectedItem = MF.Cbx_Shops.Items.Cast(Of ShopClass).Single(Function(S) S.Name = "Browsed")
+        MainPageTests.Choose(MF, "Browsed")
         Assert.Contains("Sold Bracer of the Sentinel for 2500000 credits", MF.Rtb_Items.Text)
     End Sub
 

@@ -16,7 +16,7 @@ Public Class MainPageTests
         Return CType(P.MdiChildren(0), Form1)
     End Function
 
-    Private Shared Sub Choose(ByVal MF As Form1, ByVal Name As String)
+    Friend Shared Sub Choose(ByVal MF As Form1, ByVal Name As String)
         MF.Cbx_Shops.SelectedItem = MF.Cbx_Shops.Items.Cast(Of ShopClass).Single(Function(S) S.Name = Name)
     End Sub
 
