@@ -94,6 +94,9 @@ Partial Public Class frmLogPath
                     Path = Me.Tbx_Path.Text
                     Dim Acc As RegistryKey
                     Acc = CurrentUser.OpenSubKey("Software\AO Shop Agent", True)
+                    ' The value Edit was clicked on is removed only now, so a changed name
+                    ' replaces the entry instead of adding a second one.
+                    Acc.DeleteValue(tempname, False)
                     Acc.SetValue(Navn, Path)
                     Call MsgBox("The changes made to the shop " & Navn & " has been saved.", , "Edited Shop")
                     Acc.Close()
@@ -143,9 +146,6 @@ Partial Public Class frmLogPath
 
                 Dim Acc As RegistryKey
                 Acc = CurrentUser.OpenSubKey("Software\AO Shop Agent", True)
-                ' The old value is removed now, before Save writes the new one, so a changed
-                ' name replaces the entry instead of adding a second one.
-                Acc.DeleteValue(Navn)
 
                 Call Me.Tbx_Char.Focus()
                 tempname = Me.Tbx_Char.Text
@@ -178,12 +178,15 @@ Partial Public Class frmLogPath
 
                 Dim Acc As RegistryKey
                 Acc = CurrentUser.OpenSubKey("Software\AO Shop Agent", True)
-                Acc.DeleteValue(Navn)
+                Try
+                    Acc.DeleteValue(Navn)
+                Finally
+                    Acc.Close()
+                End Try
 
                 Me.Tbx_Char.Text = ""
                 Me.Tbx_Path.Text = ""
                 Call Fill_Lbx_Chars()
-                Acc.Close()
 
             Else
                 Call MsgBox("You have to choose a shop to delete.", 64, "Information")

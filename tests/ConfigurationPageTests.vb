@@ -83,9 +83,14 @@ Public Class ConfigurationPageTests
     End Sub
 
     <Fact>
-    Public Sub EditShopSavesTheShopUnderItsNewNameAndDropsTheOld()
+    Public Sub EditShopKeepsTheShopUntilSavedThenSavesItUnderItsNewName()
         Choose("Stub")
         LP.Btn_Edit.PerformClick()
+        LP.Tbx_Path.Text = ""
+        Answer(AddressOf LP.Btn_Save.PerformClick)
+        Assert.Equal(Stub, Saved("Stub"))
+        LP.Btn_Edit.PerformClick()
+        LP.Tbx_Path.Text = Stub
         LP.Tbx_Char.Text = "Renamed"
         Assert.Equal("The changes made to the shop Renamed has been saved.", Answer(AddressOf LP.Btn_Save.PerformClick))
         Assert.Null(Saved("Stub"))
