@@ -8,6 +8,6 @@ Module Module1
     Public tempname As String
     Public temppath As String
     Public FolderPath As String
-    Public jalla As ShopClass
+    Public ShopItem As ShopClass
 
 End Module

@@ -207,18 +207,18 @@ Partial Public Class frmLogPath
             Call Me.Lbx_Chars.Items.Clear()
             Dim acc As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AO Shop Agent")
             Dim i As Integer
-            Dim Cols() As String
-            Cols = Nothing
-            Cols = acc.GetValueNames()
+            Dim ValueNames() As String
+            ValueNames = Nothing
+            ValueNames = acc.GetValueNames()
 
 
-            If Not Cols Is Nothing Then
-                ' ValueCount equals the length of Cols, so i covers every value name once.
+            If Not ValueNames Is Nothing Then
+                ' ValueCount equals the length of ValueNames, so i covers every value name once.
                 For i = 0 To acc.ValueCount - 1
-                    Navn = Cols(i)
-                    Path = CType(acc.GetValue(Cols(i).ToString), String)
-                    jalla = New ShopClass(Navn, Path, Navn)
-                    Call Me.Lbx_Chars.Items.Add(jalla)
+                    Navn = ValueNames(i)
+                    Path = CType(acc.GetValue(ValueNames(i).ToString), String)
+                    ShopItem = New ShopClass(Navn, Path, Navn)
+                    Call Me.Lbx_Chars.Items.Add(ShopItem)
                 Next
             Else
             End If
