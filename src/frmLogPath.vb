@@ -228,7 +228,7 @@ Partial Public Class frmLogPath
         End Try
     End Sub
 
-    Private Sub Btn_Main_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Main.Click
+    Private Sub Btn_Main_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Main.Click
 
         Try
 
