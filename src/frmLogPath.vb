@@ -140,7 +140,6 @@ Partial Public Class frmLogPath
 
         Try
             Flag = 2
-            Navn = Nothing
             Navn = Me.Tbx_Char.Text
             If Navn <> "" Then
 
@@ -170,7 +169,6 @@ Partial Public Class frmLogPath
     Private Sub Btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Delete.Click
 
         Try
-            Navn = Nothing
             ' The name comes from the text box, not from the list selection; DeleteValue
             ' throws ArgumentException when no value has that name.
             Navn = Me.Tbx_Char.Text
@@ -208,7 +206,6 @@ Partial Public Class frmLogPath
             Dim acc As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AO Shop Agent")
             Dim i As Integer
             Dim ValueNames() As String
-            ValueNames = Nothing
             ValueNames = acc.GetValueNames()
 
 
@@ -220,7 +217,6 @@ Partial Public Class frmLogPath
                     ShopItem = New ShopClass(Navn, Path, Navn)
                     Call Me.Lbx_Chars.Items.Add(ShopItem)
                 Next
-            Else
             End If
             Call acc.Close()
         Catch ex As Exception
@@ -235,10 +231,7 @@ Partial Public Class frmLogPath
             ' A new main form is made on every click, while this form is only hidden, so it
             ' and its state stay in memory.
             Dim MF As New Form1
-            Dim Par As New Parent
-            Dim act As System.Windows.Forms.Form = Me.MdiParent
-
-            MF.MdiParent = act
+            MF.MdiParent = Me.MdiParent
             Call MF.Show()
 
             Call Me.Hide()
@@ -278,8 +271,6 @@ Partial Public Class frmLogPath
         End Try
 
         Dim ds As DataSet = New DataSet
-
-        ds = New DataSet()
 
         ds.Tables.Add(table)
 
