@@ -21,7 +21,7 @@ Public Class Form1
         Try
             Dim acc As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\AO Shop Agent")
             For Each Shop As String In acc.GetValueNames()
-                Call Me.Cbx_Shops.Items.Add(New ShopClass(Shop, CType(acc.GetValue(Shop), String), Shop))
+                Call Me.Cbx_Shops.Items.Add(New ShopClass(Shop, acc.GetValue(Shop), Shop))
             Next
             Call acc.Close()
         Catch ex As Exception
@@ -36,7 +36,7 @@ Public Class Form1
     Private Sub Cbx_Shops_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cbx_Shops.SelectedIndexChanged
 
         Try
-            Dim Data As ShopClass = CType(Cbx_Shops.SelectedItem, ShopClass)
+            Dim Data As ShopClass = Cbx_Shops.SelectedItem
             Me.Rtb_Items.Text = System.Text.RegularExpressions.Regex.Replace(System.IO.File.ReadAllText(Data.Url), "<[^>]*>", "")
         Catch ex As Exception
             Call MsgBox(ex.Message, 16, "Error")

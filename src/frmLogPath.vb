@@ -213,7 +213,7 @@ Partial Public Class frmLogPath
                 ' ValueCount equals the length of ValueNames, so i covers every value name once.
                 For i = 0 To acc.ValueCount - 1
                     Navn = ValueNames(i)
-                    Path = CType(acc.GetValue(ValueNames(i).ToString), String)
+                    Path = acc.GetValue(ValueNames(i))
                     ShopItem = New ShopClass(Navn, Path, Navn)
                     Call Me.Lbx_Chars.Items.Add(ShopItem)
                 Next
@@ -282,7 +282,7 @@ Partial Public Class frmLogPath
             Dim Acc As RegistryKey
             Acc = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\AO Shop Agent", True)
             Dim Data As ShopClass
-            Data = CType(Lbx_Chars.SelectedItem, ShopClass)
+            Data = Lbx_Chars.SelectedItem
             ' With no selection, Navn and Path keep their last values and the boxes are filled
             ' from those.
             If Not Data Is Nothing Then
